@@ -309,8 +309,6 @@ Partial Class AddNewMovie
         'cClear
         '
         Me.cClear.AutoSize = True
-        Me.cClear.Checked = True
-        Me.cClear.CheckState = System.Windows.Forms.CheckState.Checked
         Me.cClear.ForeColor = System.Drawing.Color.White
         Me.cClear.Location = New System.Drawing.Point(39, 416)
         Me.cClear.Name = "cClear"
