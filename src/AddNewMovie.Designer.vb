@@ -140,14 +140,14 @@ Partial Class AddNewMovie
         '
         'uGenre
         '
-        Me.uGenre.AutoCompleteCustomSource.AddRange(New String() {"Action  " & Global.Microsoft.VisualBasic.ChrW(9), "Adventure  " & Global.Microsoft.VisualBasic.ChrW(9), "Animation  " & Global.Microsoft.VisualBasic.ChrW(9), "Biography", "Comedy " & Global.Microsoft.VisualBasic.ChrW(9), "Crime " & Global.Microsoft.VisualBasic.ChrW(9), "Documentary " & Global.Microsoft.VisualBasic.ChrW(9), "Drama", "Family " & Global.Microsoft.VisualBasic.ChrW(9), "Fantasy " & Global.Microsoft.VisualBasic.ChrW(9), "Film-Noir " & Global.Microsoft.VisualBasic.ChrW(9), "Game-Show", "History " & Global.Microsoft.VisualBasic.ChrW(9), "Horror " & Global.Microsoft.VisualBasic.ChrW(9), "Music " & Global.Microsoft.VisualBasic.ChrW(9), "Musical", "Mystery " & Global.Microsoft.VisualBasic.ChrW(9), "News " & Global.Microsoft.VisualBasic.ChrW(9), "Reality-TV " & Global.Microsoft.VisualBasic.ChrW(9), "Romance", "Sci-Fi " & Global.Microsoft.VisualBasic.ChrW(9), "Sport " & Global.Microsoft.VisualBasic.ChrW(9), "Talk-Show " & Global.Microsoft.VisualBasic.ChrW(9), "Thriller", "War " & Global.Microsoft.VisualBasic.ChrW(9), "Western"})
+        Me.uGenre.AutoCompleteCustomSource.AddRange(New String() {"Action", "Adventure", "Animation", "Biography", "Comedy", "Crime", "Documentary", "Drama", "Family", "Fantasy", "Film-Noir", "Game-Show", "History", "Horror", "Music", "Musical", "Mystery", "News", "Reality-TV", "Romance", "Sci-Fi", "Sport", "Talk-Show", "Thriller", "War", "Western"})
         Me.uGenre.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
         Me.uGenre.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.CustomSource
         Me.uGenre.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.uGenre.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.uGenre.ForeColor = System.Drawing.Color.White
         Me.uGenre.FormattingEnabled = True
-        Me.uGenre.Items.AddRange(New Object() {"Action", "Adventure", "Animation", "Biography", "Comedy", "Crime", "Documentary", "Drama", "Family", "Fantasy", "Film-Noir", "Game-Show", "History", "Horror", "Music", "Musical", "Mystery", "News", "Reality-TV" & Global.Microsoft.VisualBasic.ChrW(9), "Romance", "Sci-Fi", "Sport", "Talk-Show", "Thriller", "War", "Western"})
+        Me.uGenre.Items.AddRange(New Object() {"Action", "Adventure", "Animation", "Biography", "Comedy", "Crime", "Documentary", "Drama", "Family", "Fantasy", "Film-Noir", "Game-Show", "History", "Horror", "Music", "Musical", "Mystery", "News", "Reality-TV", "Romance", "Sci-Fi", "Sport", "Talk-Show", "Thriller", "War", "Western"})
         Me.uGenre.Location = New System.Drawing.Point(156, 172)
         Me.uGenre.Name = "uGenre"
         Me.uGenre.Size = New System.Drawing.Size(248, 22)

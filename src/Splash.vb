@@ -40,6 +40,10 @@ Public NotInheritable Class Splash
 
     Private Sub PictureBox1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.DoubleClick
 
-        BackgroundImage = New Bitmap(My.Resources.about_sw)
+        ' My.Resources hands out a new Bitmap on each read, so it is shown as it is, and the picture
+        ' it replaces is released.
+        Dim oldImage As Image = BackgroundImage
+        BackgroundImage = My.Resources.about_sw
+        oldImage.Dispose()
     End Sub
 End Class
