@@ -24,21 +24,21 @@ Partial Class AddNewMovie
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(AddNewMovie))
         Me.uMovie = New System.Windows.Forms.TextBox()
-        Me.Label13czxcxzcxz = New System.Windows.Forms.Label()
-        Me.Label11bvbv = New System.Windows.Forms.Label()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.Label11 = New System.Windows.Forms.Label()
         Me.uComments = New System.Windows.Forms.TextBox()
-        Me.Label10gfdgfd = New System.Windows.Forms.Label()
-        Me.Label8gfdgfd = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
         Me.uGenre = New System.Windows.Forms.ComboBox()
-        Me.Label9gdfgfd = New System.Windows.Forms.Label()
-        Me.Label7grtgr = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.lDirectorExample = New System.Windows.Forms.Label()
         Me.uDirector = New System.Windows.Forms.TextBox()
         Me.Label65 = New System.Windows.Forms.Label()
-        Me.Label5gr = New System.Windows.Forms.Label()
+        Me.lTitleExample = New System.Windows.Forms.Label()
         Me.Label45 = New System.Windows.Forms.Label()
         Me.uMovieTitle = New System.Windows.Forms.TextBox()
         Me.Label34 = New System.Windows.Forms.Label()
-        Me.Label2vbvv = New System.Windows.Forms.Label()
+        Me.lHeaderInformation = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
@@ -54,24 +54,24 @@ Partial Class AddNewMovie
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.lsta = New System.Windows.Forms.Label()
-        Me.Button1cxzcxzcxz = New System.Windows.Forms.Button()
+        Me.bAdd = New System.Windows.Forms.Button()
         Me.bClose = New System.Windows.Forms.Button()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2cxzcxz = New System.Windows.Forms.Button()
-        Me.PictureBox4gdfgdf = New System.Windows.Forms.PictureBox()
-        Me.PictureBox5gre = New System.Windows.Forms.PictureBox()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.PictureBox4 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox5 = New System.Windows.Forms.PictureBox()
         Me.PictureBox3 = New System.Windows.Forms.PictureBox()
-        Me.PictureBox1i33 = New System.Windows.Forms.PictureBox()
-        Me.PictureBox2grtgrt = New System.Windows.Forms.PictureBox()
+        Me.pHeaderLine = New System.Windows.Forms.PictureBox()
+        Me.PictureBox2 = New System.Windows.Forms.PictureBox()
         Me.uRating = New System.Windows.Forms.TextBox()
-        Me.Label12cxzcxzcxz = New System.Windows.Forms.Label()
+        Me.Label12 = New System.Windows.Forms.Label()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PictureBox4gdfgdf, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PictureBox5gre, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox5, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PictureBox1i33, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PictureBox2grtgrt, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pHeaderLine, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'uMovie
@@ -84,26 +84,26 @@ Partial Class AddNewMovie
         Me.uMovie.Size = New System.Drawing.Size(616, 22)
         Me.uMovie.TabIndex = 136
         '
-        'Label13czxcxzcxz
+        'Label13
         '
-        Me.Label13czxcxzcxz.AutoSize = True
-        Me.Label13czxcxzcxz.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label13czxcxzcxz.Location = New System.Drawing.Point(-260, 248)
-        Me.Label13czxcxzcxz.Name = "Label13czxcxzcxz"
-        Me.Label13czxcxzcxz.Size = New System.Drawing.Size(84, 14)
-        Me.Label13czxcxzcxz.TabIndex = 135
-        Me.Label13czxcxzcxz.Text = "Poster File"
+        Me.Label13.AutoSize = True
+        Me.Label13.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label13.Location = New System.Drawing.Point(-260, 248)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(84, 14)
+        Me.Label13.TabIndex = 135
+        Me.Label13.Text = "Poster File"
         '
-        'Label11bvbv
+        'Label11
         '
-        Me.Label11bvbv.AutoSize = True
-        Me.Label11bvbv.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label11bvbv.ForeColor = System.Drawing.Color.White
-        Me.Label11bvbv.Location = New System.Drawing.Point(421, 175)
-        Me.Label11bvbv.Name = "Label11bvbv"
-        Me.Label11bvbv.Size = New System.Drawing.Size(49, 14)
-        Me.Label11bvbv.TabIndex = 132
-        Me.Label11bvbv.Text = "Rating"
+        Me.Label11.AutoSize = True
+        Me.Label11.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label11.ForeColor = System.Drawing.Color.White
+        Me.Label11.Location = New System.Drawing.Point(421, 175)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(49, 14)
+        Me.Label11.TabIndex = 132
+        Me.Label11.Text = "Rating"
         '
         'uComments
         '
@@ -117,26 +117,26 @@ Partial Class AddNewMovie
         Me.uComments.Size = New System.Drawing.Size(655, 56)
         Me.uComments.TabIndex = 131
         '
-        'Label10gfdgfd
+        'Label10
         '
-        Me.Label10gfdgfd.AutoSize = True
-        Me.Label10gfdgfd.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label10gfdgfd.Location = New System.Drawing.Point(-260, 208)
-        Me.Label10gfdgfd.Name = "Label10gfdgfd"
-        Me.Label10gfdgfd.Size = New System.Drawing.Size(63, 14)
-        Me.Label10gfdgfd.TabIndex = 130
-        Me.Label10gfdgfd.Text = "Comments"
+        Me.Label10.AutoSize = True
+        Me.Label10.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label10.Location = New System.Drawing.Point(-260, 208)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(63, 14)
+        Me.Label10.TabIndex = 130
+        Me.Label10.Text = "Comments"
         '
-        'Label8gfdgfd
+        'Label8
         '
-        Me.Label8gfdgfd.AutoSize = True
-        Me.Label8gfdgfd.BackColor = System.Drawing.Color.Transparent
-        Me.Label8gfdgfd.ForeColor = System.Drawing.Color.White
-        Me.Label8gfdgfd.Location = New System.Drawing.Point(-272, 166)
-        Me.Label8gfdgfd.Name = "Label8gfdgfd"
-        Me.Label8gfdgfd.Size = New System.Drawing.Size(42, 14)
-        Me.Label8gfdgfd.TabIndex = 128
-        Me.Label8gfdgfd.Text = "Other"
+        Me.Label8.AutoSize = True
+        Me.Label8.BackColor = System.Drawing.Color.Transparent
+        Me.Label8.ForeColor = System.Drawing.Color.White
+        Me.Label8.Location = New System.Drawing.Point(-272, 166)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(42, 14)
+        Me.Label8.TabIndex = 128
+        Me.Label8.Text = "Other"
         '
         'uGenre
         '
@@ -154,27 +154,27 @@ Partial Class AddNewMovie
         Me.uGenre.Sorted = True
         Me.uGenre.TabIndex = 127
         '
-        'Label9gdfgfd
+        'Label9
         '
-        Me.Label9gdfgfd.AutoSize = True
-        Me.Label9gdfgfd.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label9gdfgfd.Location = New System.Drawing.Point(-260, 110)
-        Me.Label9gdfgfd.Name = "Label9gdfgfd"
-        Me.Label9gdfgfd.Size = New System.Drawing.Size(42, 14)
-        Me.Label9gdfgfd.TabIndex = 126
-        Me.Label9gdfgfd.Text = "Genre"
+        Me.Label9.AutoSize = True
+        Me.Label9.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label9.Location = New System.Drawing.Point(-260, 110)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(42, 14)
+        Me.Label9.TabIndex = 126
+        Me.Label9.Text = "Genre"
         '
-        'Label7grtgr
+        'lDirectorExample
         '
-        Me.Label7grtgr.AutoSize = True
-        Me.Label7grtgr.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label7grtgr.Font = New System.Drawing.Font("Consolas", 9.0!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Label7grtgr.ForeColor = System.Drawing.Color.Gray
-        Me.Label7grtgr.Location = New System.Drawing.Point(578, 135)
-        Me.Label7grtgr.Name = "Label7grtgr"
-        Me.Label7grtgr.Size = New System.Drawing.Size(140, 14)
-        Me.Label7grtgr.TabIndex = 125
-        Me.Label7grtgr.Text = "e.g. ""George Lucas"""
+        Me.lDirectorExample.AutoSize = True
+        Me.lDirectorExample.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.lDirectorExample.Font = New System.Drawing.Font("Consolas", 9.0!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lDirectorExample.ForeColor = System.Drawing.Color.Gray
+        Me.lDirectorExample.Location = New System.Drawing.Point(578, 135)
+        Me.lDirectorExample.Name = "lDirectorExample"
+        Me.lDirectorExample.Size = New System.Drawing.Size(140, 14)
+        Me.lDirectorExample.TabIndex = 125
+        Me.lDirectorExample.Text = "e.g. ""George Lucas"""
         '
         'uDirector
         '
@@ -197,17 +197,17 @@ Partial Class AddNewMovie
         Me.Label65.TabIndex = 123
         Me.Label65.Text = "Director"
         '
-        'Label5gr
+        'lTitleExample
         '
-        Me.Label5gr.AutoSize = True
-        Me.Label5gr.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label5gr.Font = New System.Drawing.Font("Consolas", 9.0!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Label5gr.ForeColor = System.Drawing.Color.Gray
-        Me.Label5gr.Location = New System.Drawing.Point(153, 135)
-        Me.Label5gr.Name = "Label5gr"
-        Me.Label5gr.Size = New System.Drawing.Size(203, 14)
-        Me.Label5gr.TabIndex = 121
-        Me.Label5gr.Text = "e.g. ""Star Wars: A New Hope"""
+        Me.lTitleExample.AutoSize = True
+        Me.lTitleExample.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.lTitleExample.Font = New System.Drawing.Font("Consolas", 9.0!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lTitleExample.ForeColor = System.Drawing.Color.Gray
+        Me.lTitleExample.Location = New System.Drawing.Point(153, 135)
+        Me.lTitleExample.Name = "lTitleExample"
+        Me.lTitleExample.Size = New System.Drawing.Size(203, 14)
+        Me.lTitleExample.TabIndex = 121
+        Me.lTitleExample.Text = "e.g. ""Star Wars: A New Hope"""
         '
         'Label45
         '
@@ -240,16 +240,16 @@ Partial Class AddNewMovie
         Me.Label34.TabIndex = 118
         Me.Label34.Text = "Movie Title"
         '
-        'Label2vbvv
+        'lHeaderInformation
         '
-        Me.Label2vbvv.AutoSize = True
-        Me.Label2vbvv.BackColor = System.Drawing.Color.Transparent
-        Me.Label2vbvv.ForeColor = System.Drawing.Color.White
-        Me.Label2vbvv.Location = New System.Drawing.Point(-275, -2)
-        Me.Label2vbvv.Name = "Label2vbvv"
-        Me.Label2vbvv.Size = New System.Drawing.Size(133, 14)
-        Me.Label2vbvv.TabIndex = 115
-        Me.Label2vbvv.Text = "Header Information"
+        Me.lHeaderInformation.AutoSize = True
+        Me.lHeaderInformation.BackColor = System.Drawing.Color.Transparent
+        Me.lHeaderInformation.ForeColor = System.Drawing.Color.White
+        Me.lHeaderInformation.Location = New System.Drawing.Point(-275, -2)
+        Me.lHeaderInformation.Name = "lHeaderInformation"
+        Me.lHeaderInformation.Size = New System.Drawing.Size(133, 14)
+        Me.lHeaderInformation.TabIndex = 115
+        Me.lHeaderInformation.Text = "Header Information"
         '
         'Label1
         '
@@ -405,19 +405,19 @@ Partial Class AddNewMovie
         Me.lsta.Text = "Label8"
         Me.lsta.Visible = False
         '
-        'Button1cxzcxzcxz
+        'bAdd
         '
-        Me.Button1cxzcxzcxz.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Button1cxzcxzcxz.BackgroundImage = CType(resources.GetObject("Button1cxzcxzcxz.BackgroundImage"), System.Drawing.Image)
-        Me.Button1cxzcxzcxz.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.Button1cxzcxzcxz.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.Button1cxzcxzcxz.ForeColor = System.Drawing.Color.WhiteSmoke
-        Me.Button1cxzcxzcxz.Location = New System.Drawing.Point(761, 384)
-        Me.Button1cxzcxzcxz.Name = "Button1cxzcxzcxz"
-        Me.Button1cxzcxzcxz.Size = New System.Drawing.Size(108, 27)
-        Me.Button1cxzcxzcxz.TabIndex = 111
-        Me.Button1cxzcxzcxz.Text = "Add Movie"
-        Me.Button1cxzcxzcxz.UseVisualStyleBackColor = False
+        Me.bAdd.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.bAdd.BackgroundImage = CType(resources.GetObject("bAdd.BackgroundImage"), System.Drawing.Image)
+        Me.bAdd.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.bAdd.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.bAdd.ForeColor = System.Drawing.Color.WhiteSmoke
+        Me.bAdd.Location = New System.Drawing.Point(761, 384)
+        Me.bAdd.Name = "bAdd"
+        Me.bAdd.Size = New System.Drawing.Size(108, 27)
+        Me.bAdd.TabIndex = 111
+        Me.bAdd.Text = "Add Movie"
+        Me.bAdd.UseVisualStyleBackColor = False
         '
         'bClose
         '
@@ -458,39 +458,39 @@ Partial Class AddNewMovie
         Me.Button1.Text = "..."
         Me.Button1.UseVisualStyleBackColor = False
         '
-        'Button2cxzcxz
+        'Button2
         '
-        Me.Button2cxzcxz.BackColor = System.Drawing.Color.DimGray
-        Me.Button2cxzcxz.BackgroundImage = CType(resources.GetObject("Button2cxzcxz.BackgroundImage"), System.Drawing.Image)
-        Me.Button2cxzcxz.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.Button2cxzcxz.Font = New System.Drawing.Font("Consolas", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Button2cxzcxz.ForeColor = System.Drawing.Color.WhiteSmoke
-        Me.Button2cxzcxz.Location = New System.Drawing.Point(777, 308)
-        Me.Button2cxzcxz.Name = "Button2cxzcxz"
-        Me.Button2cxzcxz.Size = New System.Drawing.Size(33, 24)
-        Me.Button2cxzcxz.TabIndex = 137
-        Me.Button2cxzcxz.Text = "..."
-        Me.Button2cxzcxz.UseVisualStyleBackColor = False
+        Me.Button2.BackColor = System.Drawing.Color.DimGray
+        Me.Button2.BackgroundImage = CType(resources.GetObject("Button2.BackgroundImage"), System.Drawing.Image)
+        Me.Button2.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.Button2.Font = New System.Drawing.Font("Consolas", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Button2.ForeColor = System.Drawing.Color.WhiteSmoke
+        Me.Button2.Location = New System.Drawing.Point(777, 308)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(33, 24)
+        Me.Button2.TabIndex = 137
+        Me.Button2.Text = "..."
+        Me.Button2.UseVisualStyleBackColor = False
         '
-        'PictureBox4gdfgdf
+        'PictureBox4
         '
-        Me.PictureBox4gdfgdf.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.PictureBox4gdfgdf.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.PictureBox4gdfgdf.Location = New System.Drawing.Point(39, 294)
-        Me.PictureBox4gdfgdf.Name = "PictureBox4gdfgdf"
-        Me.PictureBox4gdfgdf.Size = New System.Drawing.Size(830, 82)
-        Me.PictureBox4gdfgdf.TabIndex = 129
-        Me.PictureBox4gdfgdf.TabStop = False
+        Me.PictureBox4.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.PictureBox4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox4.Location = New System.Drawing.Point(39, 294)
+        Me.PictureBox4.Name = "PictureBox4"
+        Me.PictureBox4.Size = New System.Drawing.Size(830, 82)
+        Me.PictureBox4.TabIndex = 129
+        Me.PictureBox4.TabStop = False
         '
-        'PictureBox5gre
+        'PictureBox5
         '
-        Me.PictureBox5gre.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.PictureBox5gre.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.PictureBox5gre.Location = New System.Drawing.Point(39, 90)
-        Me.PictureBox5gre.Name = "PictureBox5gre"
-        Me.PictureBox5gre.Size = New System.Drawing.Size(830, 198)
-        Me.PictureBox5gre.TabIndex = 117
-        Me.PictureBox5gre.TabStop = False
+        Me.PictureBox5.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.PictureBox5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox5.Location = New System.Drawing.Point(39, 90)
+        Me.PictureBox5.Name = "PictureBox5"
+        Me.PictureBox5.Size = New System.Drawing.Size(830, 198)
+        Me.PictureBox5.TabIndex = 117
+        Me.PictureBox5.TabStop = False
         '
         'PictureBox3
         '
@@ -501,23 +501,23 @@ Partial Class AddNewMovie
         Me.PictureBox3.TabIndex = 116
         Me.PictureBox3.TabStop = False
         '
-        'PictureBox1i33
+        'pHeaderLine
         '
-        Me.PictureBox1i33.BackColor = System.Drawing.Color.DimGray
-        Me.PictureBox1i33.Location = New System.Drawing.Point(-20, 67)
-        Me.PictureBox1i33.Name = "PictureBox1i33"
-        Me.PictureBox1i33.Size = New System.Drawing.Size(962, 1)
-        Me.PictureBox1i33.TabIndex = 114
-        Me.PictureBox1i33.TabStop = False
+        Me.pHeaderLine.BackColor = System.Drawing.Color.DimGray
+        Me.pHeaderLine.Location = New System.Drawing.Point(-20, 67)
+        Me.pHeaderLine.Name = "pHeaderLine"
+        Me.pHeaderLine.Size = New System.Drawing.Size(962, 1)
+        Me.pHeaderLine.TabIndex = 114
+        Me.pHeaderLine.TabStop = False
         '
-        'PictureBox2grtgrt
+        'PictureBox2
         '
-        Me.PictureBox2grtgrt.BackColor = System.Drawing.Color.Black
-        Me.PictureBox2grtgrt.Location = New System.Drawing.Point(-9, 66)
-        Me.PictureBox2grtgrt.Name = "PictureBox2grtgrt"
-        Me.PictureBox2grtgrt.Size = New System.Drawing.Size(962, 1)
-        Me.PictureBox2grtgrt.TabIndex = 113
-        Me.PictureBox2grtgrt.TabStop = False
+        Me.PictureBox2.BackColor = System.Drawing.Color.Black
+        Me.PictureBox2.Location = New System.Drawing.Point(-9, 66)
+        Me.PictureBox2.Name = "PictureBox2"
+        Me.PictureBox2.Size = New System.Drawing.Size(962, 1)
+        Me.PictureBox2.TabIndex = 113
+        Me.PictureBox2.TabStop = False
         '
         'uRating
         '
@@ -530,27 +530,27 @@ Partial Class AddNewMovie
         Me.uRating.Size = New System.Drawing.Size(62, 22)
         Me.uRating.TabIndex = 161
         '
-        'Label12cxzcxzcxz
+        'Label12
         '
-        Me.Label12cxzcxzcxz.AutoSize = True
-        Me.Label12cxzcxzcxz.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label12cxzcxzcxz.Font = New System.Drawing.Font("Consolas", 9.0!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Label12cxzcxzcxz.ForeColor = System.Drawing.Color.Gray
-        Me.Label12cxzcxzcxz.Location = New System.Drawing.Point(544, 175)
-        Me.Label12cxzcxzcxz.Name = "Label12cxzcxzcxz"
-        Me.Label12cxzcxzcxz.Size = New System.Drawing.Size(84, 14)
-        Me.Label12cxzcxzcxz.TabIndex = 163
-        Me.Label12cxzcxzcxz.Text = "e.g. ""9/10"""
+        Me.Label12.AutoSize = True
+        Me.Label12.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label12.Font = New System.Drawing.Font("Consolas", 9.0!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label12.ForeColor = System.Drawing.Color.Gray
+        Me.Label12.Location = New System.Drawing.Point(544, 175)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(84, 14)
+        Me.Label12.TabIndex = 163
+        Me.Label12.Text = "e.g. ""9/10"""
         '
         'AddNewMovie
         '
-        Me.AcceptButton = Me.Button1cxzcxzcxz
+        Me.AcceptButton = Me.bAdd
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.CancelButton = Me.bClose
         Me.ClientSize = New System.Drawing.Size(909, 459)
-        Me.Controls.Add(Me.Label12cxzcxzcxz)
+        Me.Controls.Add(Me.Label12)
         Me.Controls.Add(Me.uRating)
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.lsta)
@@ -568,29 +568,29 @@ Partial Class AddNewMovie
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.Button2cxzcxz)
+        Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.uMovie)
-        Me.Controls.Add(Me.Label13czxcxzcxz)
-        Me.Controls.Add(Me.Label11bvbv)
+        Me.Controls.Add(Me.Label13)
+        Me.Controls.Add(Me.Label11)
         Me.Controls.Add(Me.uComments)
-        Me.Controls.Add(Me.Label10gfdgfd)
-        Me.Controls.Add(Me.PictureBox4gdfgdf)
-        Me.Controls.Add(Me.Label8gfdgfd)
+        Me.Controls.Add(Me.Label10)
+        Me.Controls.Add(Me.PictureBox4)
+        Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.uGenre)
-        Me.Controls.Add(Me.Label9gdfgfd)
-        Me.Controls.Add(Me.Label7grtgr)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.lDirectorExample)
         Me.Controls.Add(Me.uDirector)
         Me.Controls.Add(Me.Label65)
-        Me.Controls.Add(Me.Label5gr)
+        Me.Controls.Add(Me.lTitleExample)
         Me.Controls.Add(Me.Label45)
         Me.Controls.Add(Me.uMovieTitle)
         Me.Controls.Add(Me.Label34)
-        Me.Controls.Add(Me.PictureBox5gre)
+        Me.Controls.Add(Me.PictureBox5)
         Me.Controls.Add(Me.PictureBox3)
-        Me.Controls.Add(Me.Label2vbvv)
-        Me.Controls.Add(Me.PictureBox1i33)
-        Me.Controls.Add(Me.PictureBox2grtgrt)
-        Me.Controls.Add(Me.Button1cxzcxzcxz)
+        Me.Controls.Add(Me.lHeaderInformation)
+        Me.Controls.Add(Me.pHeaderLine)
+        Me.Controls.Add(Me.PictureBox2)
+        Me.Controls.Add(Me.bAdd)
         Me.Font = New System.Drawing.Font("Consolas", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -599,38 +599,38 @@ Partial Class AddNewMovie
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Add New Movie"
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PictureBox4gdfgdf, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PictureBox5gre, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox5, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PictureBox1i33, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PictureBox2grtgrt, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pHeaderLine, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Button2cxzcxz As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents uMovie As System.Windows.Forms.TextBox
-    Friend WithEvents Label13czxcxzcxz As System.Windows.Forms.Label
-    Friend WithEvents Label11bvbv As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents uComments As System.Windows.Forms.TextBox
-    Friend WithEvents Label10gfdgfd As System.Windows.Forms.Label
-    Friend WithEvents PictureBox4gdfgdf As System.Windows.Forms.PictureBox
-    Friend WithEvents Label8gfdgfd As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents uGenre As System.Windows.Forms.ComboBox
-    Friend WithEvents Label9gdfgfd As System.Windows.Forms.Label
-    Friend WithEvents Label7grtgr As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents lDirectorExample As System.Windows.Forms.Label
     Friend WithEvents uDirector As System.Windows.Forms.TextBox
     Friend WithEvents Label65 As System.Windows.Forms.Label
-    Friend WithEvents Label5gr As System.Windows.Forms.Label
+    Friend WithEvents lTitleExample As System.Windows.Forms.Label
     Friend WithEvents Label45 As System.Windows.Forms.Label
     Friend WithEvents uMovieTitle As System.Windows.Forms.TextBox
     Friend WithEvents Label34 As System.Windows.Forms.Label
-    Friend WithEvents PictureBox5gre As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
-    Friend WithEvents Label2vbvv As System.Windows.Forms.Label
-    Friend WithEvents PictureBox1i33 As System.Windows.Forms.PictureBox
-    Friend WithEvents PictureBox2grtgrt As System.Windows.Forms.PictureBox
-    Friend WithEvents Button1cxzcxzcxz As System.Windows.Forms.Button
+    Friend WithEvents lHeaderInformation As System.Windows.Forms.Label
+    Friend WithEvents pHeaderLine As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents bAdd As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
@@ -650,5 +650,5 @@ Partial Class AddNewMovie
     Friend WithEvents lsta As System.Windows.Forms.Label
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents uRating As System.Windows.Forms.TextBox
-    Friend WithEvents Label12cxzcxzcxz As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
 End Class

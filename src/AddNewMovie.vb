@@ -39,7 +39,7 @@ Public Class AddNewMovie
         uMovieTitle.Select()
     End Sub
 
-    Private Sub Button1cxzcxzcxz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1cxzcxzcxz.Click
+    Private Sub bAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bAdd.Click
         ' The Data folder must exist before the FileStream in AddSon, or opening the file fails.
         Dim myDir As Boolean = Directory.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Wufu\Data\")
         If myDir = True Then
@@ -129,7 +129,7 @@ Public Class AddNewMovie
         My.Settings.Save()
     End Sub
 
-    Private Sub Button2cxzcxz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2cxzcxz.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim rValue As System.Windows.Forms.DialogResult
         rValue = SelectMovie.ShowDialog()
 

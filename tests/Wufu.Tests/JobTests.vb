@@ -77,7 +77,7 @@ Public Class JobTests
                 Dim movie As String = Path.GetTempFileName()
                 Dim poster As String = Path.GetTempFileName()
                 dialog.SelectMovie.FileName = movie
-                Assert.Equal("Select a movie file", AcceptModal(AddressOf dialog.Button2cxzcxz.PerformClick))
+                Assert.Equal("Select a movie file", AcceptModal(AddressOf dialog.Button2.PerformClick))
                 dialog.SelectPoster.FileName = poster
                 Assert.Equal("Select a poster file", AcceptModal(AddressOf dialog.Button1.PerformClick))
                 Assert.Equal(movie, dialog.uMovie.Text)

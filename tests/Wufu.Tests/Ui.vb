@@ -53,7 +53,7 @@ Friend Module Ui
         dialog.uRating.Text = "9/10"
         dialog.uMovie.Text = "/movies/" & title & ".avi"
         dialog.uPoster.Text = poster
-        dialog.Button1cxzcxzcxz.PerformClick()
+        dialog.bAdd.PerformClick()
     End Sub
 
     ' The fields of a row, in the order AddSon writes them.
