@@ -41,10 +41,7 @@ Public Class AddNewMovie
 
     Private Sub bAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bAdd.Click
         ' The Data folder must exist before the FileStream in AddSon, or opening the file fails.
-        Dim myDir As Boolean = Directory.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Wufu\Data\")
-        If myDir = True Then
-
-        Else
+        If Not Directory.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Wufu\Data\") Then
             Directory.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Wufu\Data\")
         End If
 
@@ -130,10 +127,7 @@ Public Class AddNewMovie
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim rValue As System.Windows.Forms.DialogResult
-        rValue = SelectMovie.ShowDialog()
-
-        If rValue = System.Windows.Forms.DialogResult.OK Then
+        If SelectMovie.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             uMovie.Text = SelectMovie.FileName
         End If
     End Sub
@@ -143,10 +137,7 @@ Public Class AddNewMovie
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim rValue As System.Windows.Forms.DialogResult
-        rValue = SelectPoster.ShowDialog()
-
-        If rValue = System.Windows.Forms.DialogResult.OK Then
+        If SelectPoster.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             uPoster.Text = SelectPoster.FileName
         End If
     End Sub
