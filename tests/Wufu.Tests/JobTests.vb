@@ -1,4 +1,4 @@
-' One short test for each job of ../shared/JOBS.md, through the program's own forms.
+' One short test for each job the program offers, through its own forms.
 Public Class JobTests
 
     <Fact>
